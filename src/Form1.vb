@@ -20,10 +20,10 @@ Partial Public Class Form1
 			' Note that Blocking must be set to true, else control
 			' will return immediately, form will unload, and function
 			' will not execute.
-			Timer1.Enabled = True
 		Catch ex As Exception
 			' do nothing, end program.
 		End Try
+		Timer1.Enabled = True
 	End Sub
 	
 	''' <summary>

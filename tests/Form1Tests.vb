@@ -23,4 +23,9 @@ Public Class Form1Tests
 	Public Sub SwitchesTheRadioOffAndEnds()
 		Assert.Contains("radiocontrol c0", Run(Path.Combine(Built, "..", "..", "..", "..", "stubs")))
 	End Sub
+
+	<Fact>
+	Public Sub EndsWhenTheRadioToolCannotBeStarted()
+		Assert.Equal("", Run(Path.GetTempPath()))
+	End Sub
 End Class
