@@ -1,7 +1,3 @@
-Imports System.Diagnostics
-Imports System.IO
-Imports Xunit
-
 Public Class Form1Tests
 	Private Shared ReadOnly Built As String = AppDomain.CurrentDomain.BaseDirectory
 
